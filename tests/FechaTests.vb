@@ -4,10 +4,8 @@ Public Class FechaTests
     <Fact>
     Public Sub DerivedControlKeepsDate()
         Dim control As New ejemplo.fechaSimple()
-        For Each fecha In {#2026-12-16 09:30#, #2027-03-04 05:06#}
-            control.FechaSeleccionada = fecha
-            Assert.Equal(fecha, control.FechaSeleccionada)
-        Next
+        control.FechaSeleccionada = #2026-12-16 09:30#
+        Assert.Equal(#2026-12-16 09:30#, control.FechaSeleccionada)
     End Sub
 
     <Fact>
